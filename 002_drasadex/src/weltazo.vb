@@ -1,7 +1,7 @@
 Imports drasadex.usaepay
 Module weltazo
     Dim reqPath As String = "C:\\DALTENIA"
-    Dim exePath As String
+    Dim exePath As String = AppDomain.CurrentDomain.BaseDirectory
     Sub Main()
 
         Console.WriteLine("WeltaZo Credit Card Processing - Version 1.1")
