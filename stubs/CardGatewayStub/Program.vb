@@ -18,7 +18,9 @@ Module Program
                 Dim request = XDocument.Load(context.Request.InputStream)
                 Dim call1 = request.Descendants().First(Function(e) e.Name.LocalName = "Body").Elements().First()
                 If call1.Name.LocalName <> "runSale" Then Throw New NotSupportedException(call1.Name.LocalName & " is not served here")
-                answer = Envelope("<runSaleResponse xmlns=""urn:usaepay""><runSaleReturn>" & RunSale(request) & "</runSaleReturn></runSaleResponse>")
+                Dim result = RunSale(request)
+                Console.WriteLine("runSale " & String.Join(" ", {"SourceKey", "CardNumber", "CardExpiration", "Amount", "Phone"}.Select(Function(n) n & "=" & Value(request, n))) & ": " & result)
+                answer = Envelope("<runSaleResponse xmlns=""urn:usaepay""><runSaleReturn>" & result & "</runSaleReturn></runSaleResponse>")
                 context.Response.StatusCode = 200
             Catch ex As Exception
                 answer = Envelope("<soap:Fault><faultcode>soap:Client</faultcode><faultstring>" & Security.SecurityElement.Escape(ex.Message) & "</faultstring></soap:Fault>")
