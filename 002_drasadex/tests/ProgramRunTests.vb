@@ -14,6 +14,7 @@ Public Class ProgramRunTests
         gateway = Start("CardGatewayStub.exe", gatewayPort & " KEY1", AppDomain.CurrentDomain.BaseDirectory)
         AddHandler gateway.OutputDataReceived, Sub(sender, e) gatewayLog.Enqueue(e.Data)
         gateway.BeginOutputReadLine()
+        CopyProgram(gatewayPort)
         Dim deadline = Date.Now.AddSeconds(20)
         Do Until Listening(gatewayPort) OrElse Date.Now > deadline
             Threading.Thread.Sleep(100)
@@ -84,7 +85,6 @@ Public Class ProgramRunTests
 
     <Fact>
     Public Sub ApprovedCharge_AnswersYYAndTheReferenceNumber()
-        CopyProgram(gatewayPort)
         Dim answer = Charge("KEY1", """Ann Lee"",""ann@example.com"",""555-123-4567"",""4111111111111111"",""" & NextYear() & "08"",""12.50""")
         Assert.Matches("^YY[0-9]+$", answer)
         Assert.NotEqual(answer, Charge("KEY1", "Bo,bo@example.com,555-0100,4012888888881881," & NextYear() & "01,3"))
@@ -93,7 +93,6 @@ Public Class ProgramRunTests
 
     <Fact>
     Public Sub DeclinesAndErrors_AnswerNNDeclinedOrNNError()
-        CopyProgram(gatewayPort)
         Assert.Equal("NNDeclinedCard Expired", Charge("KEY1", "Ann,a@example.com,555-1234,4111111111111111,2001,12.50"))
         Assert.Equal("NNErrorSpecified source key not found.", Charge("OTHER", "Ann,a@example.com,555-1234,4111111111111111," & NextYear() & "08,12.50"))
         CopyProgram(FreePort())
@@ -102,7 +101,6 @@ Public Class ProgramRunTests
 
     <Fact>
     Public Sub NoArguments_AnswersAnErrorAndEndsWithCode500()
-        CopyProgram(gatewayPort)
         File.WriteAllText(Path.Combine(folder, "stale.ans"), "YY1")
         Assert.Equal(500 And &HFF, Run("") And &HFF)
         Assert.False(File.Exists(Path.Combine(folder, "stale.ans")))
