@@ -40,18 +40,17 @@ Module weltazo
         Console.WriteLine("Req Path: " + fileName)
         Dim reqFileDataStr As String = My.Computer.FileSystem.ReadAllText(fileName)
         Console.WriteLine("Req file read: " + reqFileDataStr.Length.ToString() + " chars")
-        ' Quotes are stripped before splitting, so a quoted field holding a comma splits in two
-        ' and shifts the fixed positions 2 to 5.
-        reqFileDataStr = reqFileDataStr.Replace("""", "")
-        Dim csv() As String = reqFileDataStr.Split(","c)
+        ' A quoted field may hold a comma, as in "Lee, Ann".
+        Dim parser As New FileIO.TextFieldParser(New IO.StringReader(reqFileDataStr)) With {.Delimiters = {","}, .HasFieldsEnclosedInQuotes = True}
+        Dim csv() As String = parser.ReadFields()
         Dim t As New transaction
         t.PhoneNumber = csv(2).Replace("-", "")
         t.cardNumber = csv(3).Trim()
         ' The two halves of the expiry are swapped: "2612" becomes "1226". The field must be at
         ' least four characters long.
         t.expDate = csv(4).Substring(2, 2) + csv(4).Substring(0, 2)
-        ' This parses with the current culture's decimal separator.
-        t.amount = Convert.ToDecimal(csv(5).Trim())
+        ' The amount is written with a dot, whatever the machine's culture.
+        t.amount = Convert.ToDecimal(csv(5).Trim(), Globalization.CultureInfo.InvariantCulture)
         ' The request file is deleted before the card is charged, so it is gone even if the charge
         ' fails.
         System.IO.File.Delete(fileName)
@@ -59,9 +58,8 @@ Module weltazo
 
     End Function
     Public Sub writeAnsFile(ByVal t As transaction)
-        ' Every "req" in the path is replaced, directories included: "C:\x\105.req" becomes
-        ' "C:\x\105.ans".
-        IO.File.Delete(reqPath.Replace("req", "ans"))
+        ' Only the "req" at the end of the path is replaced: "C:\x\105.req" becomes "C:\x\105.ans".
+        IO.File.Delete(Text.RegularExpressions.Regex.Replace(reqPath, "req$", "ans"))
         Dim ansStr As String = ""
         If t.approved = True Then
             ansStr = "YY" + t.refNumber
@@ -75,14 +73,14 @@ Module weltazo
 
             End If
         End If
-        System.IO.File.WriteAllText(reqPath.Replace("req", "ans"), ansStr)
+        System.IO.File.WriteAllText(Text.RegularExpressions.Regex.Replace(reqPath, "req$", "ans"), ansStr)
         Console.WriteLine("ans writen")
     End Sub
     Public Sub writeErrorAnsFile(ByVal message As String)
         For Each foundFile As String In My.Computer.FileSystem.GetFiles(New Uri(exePath).LocalPath, FileIO.SearchOption.SearchTopLevelOnly, "*.ans")
             IO.File.Delete(foundFile)
         Next
-        System.IO.File.WriteAllText(reqPath.Replace("req", "ans"), "N" + message)
+        System.IO.File.WriteAllText(Text.RegularExpressions.Regex.Replace(reqPath, "req$", "ans"), "N" + message)
         Console.WriteLine("error ans writen")
         ' This ends the process with code 500, so the caller never resumes.
         Environment.Exit(500)

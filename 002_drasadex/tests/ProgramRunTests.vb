@@ -1,11 +1,12 @@
 ''' <summary>
 ''' Runs drasadex.exe as its callers do, a process of its own in a folder of the test's own, against
-''' the card gateway stand-in of stubs/ started on a free port.
+''' the card gateway stand-in of stubs/ started on a free port, under a culture that writes decimals
+''' with a comma. The folder's name holds "req", which only the request file's extension gives up to "ans".
 ''' </summary>
 Public Class ProgramRunTests
     Implements IDisposable
 
-    Private ReadOnly folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "drasadex-" & Guid.NewGuid().ToString("N"))).FullName
+    Private ReadOnly folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "drasadex-requests-" & Guid.NewGuid().ToString("N"))).FullName
     Private ReadOnly gatewayPort As Integer = FreePort()
     Private ReadOnly gateway As Process
     Private ReadOnly gatewayLog As New Concurrent.ConcurrentQueue(Of String)
@@ -50,6 +51,7 @@ Public Class ProgramRunTests
             info.FileName = "mono"
         End If
         info.WorkingDirectory = workingFolder
+        info.EnvironmentVariables("LANG") = "de_DE.UTF-8"
         info.UseShellExecute = False
         info.RedirectStandardOutput = True
         Return Process.Start(info)
@@ -85,7 +87,7 @@ Public Class ProgramRunTests
 
     <Fact>
     Public Sub ApprovedCharge_AnswersYYAndTheReferenceNumber()
-        Dim answer = Charge("KEY1", """Ann Lee"",""ann@example.com"",""555-123-4567"",""4111111111111111"",""" & NextYear() & "08"",""12.50""")
+        Dim answer = Charge("KEY1", """Lee, Ann"",""ann@example.com"",""555-123-4567"",""4111111111111111"",""" & NextYear() & "08"",""12.50""")
         Assert.Matches("^YY[0-9]+$", answer)
         Assert.NotEqual(answer, Charge("KEY1", "Bo,bo@example.com,555-0100,4012888888881881," & NextYear() & "01,3"))
         Assert.Contains("SourceKey=KEY1 CardNumber=4111111111111111 CardExpiration=08" & NextYear() & " Amount=12.5 Phone=5551234567: ", String.Join(vbLf, gatewayLog))
