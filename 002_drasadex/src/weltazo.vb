@@ -1,6 +1,6 @@
 Imports drasadex.usaepay
 Module weltazo
-    Dim reqPath As String = "C:\\DALTENIA"
+    Dim reqPath As String = "C:\DALTENIA"
     Dim exePath As String = AppDomain.CurrentDomain.BaseDirectory
     Sub Main()
 
@@ -24,7 +24,7 @@ Module weltazo
             writeErrorAnsFile(" exe error, no merchantSourceKey was passed")
         End If
         If String.IsNullOrEmpty(filePath) Then
-            filePath = "C:\\DALTENIA\\105182015.req"
+            filePath = "C:\DALTENIA\105182015.req"
             reqPath = filePath
         End If
         Dim p = readReqFile(filePath)

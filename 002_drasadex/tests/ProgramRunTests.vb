@@ -106,6 +106,6 @@ Public Class ProgramRunTests
         File.WriteAllText(Path.Combine(folder, "stale.ans"), "YY1")
         Assert.Equal(500 And &HFF, Run("") And &HFF)
         Assert.False(File.Exists(Path.Combine(folder, "stale.ans")))
-        Assert.Equal("N exe error, no merchantSourceKey was passed", File.ReadAllText(Path.Combine(folder, "C:\\DALTENIA")))
+        Assert.Equal("N exe error, no merchantSourceKey was passed", File.ReadAllText(Path.Combine(folder, "C:\DALTENIA")))
     End Sub
 End Class
